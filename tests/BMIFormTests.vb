@@ -90,22 +90,18 @@ Public Class BMIFormTests
     Public Sub ClearButtonsClearTheirOwnBoxes()
         Using form = Started()
             Dim all = {"feet", "inches", "pounds", "BMIeng", "meters", "kilograms", "bmimet"}
-            Fill(form, "feet", "5", "inches", "10", "pounds", "160")
-            Click(form, "execeng")
-            Fill(form, "meters", "1.75", "kilograms", "70")
-            Click(form, "execmet")
             Dim clears = {({"clrfeet", "feet", "inches"}), ({"clrlbs", "pounds"}), ({"clrbmieng", "BMIeng", "rateng"}),
                           ({"clrmeters", "meters"}), ({"clearkgs", "kilograms"}), ({"clearbmimet", "bmimet", "ratmet"})}
             For Each clear In clears
+                Fill(form, "feet", "5", "inches", "10", "pounds", "160", "BMIeng", "", "meters", "1.75", "kilograms", "70", "bmimet", "")
+                Click(form, "execeng")
+                Click(form, "execmet")
                 Click(form, clear(0))
                 For Each name In all.Concat({"rateng", "ratmet"})
                     Assert.Equal(clear.Contains(name), form.Controls(name).Text = "")
                 Next
                 Assert.Equal(Not clear.Contains("rateng"), form.Controls("rateng").Visible)
                 Assert.Equal(Not clear.Contains("ratmet"), form.Controls("ratmet").Visible)
-                Fill(form, "feet", "5", "inches", "10", "pounds", "160", "BMIeng", "", "meters", "1.75", "kilograms", "70", "bmimet", "")
-                Click(form, "execeng")
-                Click(form, "execmet")
             Next
             Click(form, "clearall")
             Assert.All(all.Concat({"rateng", "ratmet", "rtb1"}), Sub(name) Assert.Equal("", form.Controls(name).Text))
