@@ -118,6 +118,10 @@ Public Class BMIForm
         MsgBox("Sorry. One of the three text boxes of Weight, Height and BMI must be clear for the program to know which missing variable to calculate. Twi must be fiixed in")
     End Sub
 
+    Public Sub warnempty()
+        MsgBox("Sorry. Two of the three text boxes of Weight, Height and BMI must be filled in for the program to calculate the third.")
+    End Sub
+
     Private Sub poundsfeet()
         ' ENGLISH
         ' THE BMI NUMBER IS NOT AN INPUT
@@ -192,6 +196,11 @@ Public Class BMIForm
         rateng.Visible = False
 
         '  AT LEAST TWO OF THE PARAMETERS MUST BE ENTERED TO BEGIN.
+        If (BMIeng.Text = "" And pounds.Text = "") Or (feet.Text = "" And inches.Text = "" And (BMIeng.Text = "" Or pounds.Text = "")) Then
+            warnempty()
+            Exit Sub
+        End If
+
         If (BMIeng.Text = "") Then
             poundsfeet()
             Exit Sub
@@ -215,6 +224,10 @@ Public Class BMIForm
     Private Sub execmet_Click(sender As Object, e As EventArgs) Handles execmet.Click
         ratmet.Visible = False
         '   At LEAST TWO OF THE PARAMETERS MUST BE ENTERED TO BEGIN.
+        If (bmimet.Text = "" And kilograms.Text = "") Or (meters.Text = "" And (bmimet.Text = "" Or kilograms.Text = "")) Then
+            warnempty()
+            Exit Sub
+        End If
         ' Calculate BMI
         If (bmimet.Text = "") Then
             meterskg()

@@ -58,14 +58,15 @@ Public Class BMIFormTests
         End Using
     End Sub
 
+    ' Every box filled leaves nothing to solve; one box filled leaves too little.
     <Theory>
-    <InlineData("execeng", "rateng", "feet", "inches", "pounds", "BMIeng")>
-    <InlineData("execmet", "ratmet", "meters", "kilograms", "bmimet")>
-    Public Sub ExecuteWithEveryBoxFilledWarnsAndComputesNothing(execute As String, rating As String, ParamArray boxes() As String)
+    <InlineData("execeng", "rateng", "feet", "1", "inches", "1", "pounds", "1", "BMIeng", "1")>
+    <InlineData("execmet", "ratmet", "meters", "1", "kilograms", "1", "bmimet", "1")>
+    <InlineData("execeng", "rateng", "feet", "", "inches", "", "pounds", "160", "BMIeng", "")>
+    <InlineData("execmet", "ratmet", "meters", "", "kilograms", "70", "bmimet", "")>
+    Public Sub ExecuteWithoutOneBlankBoxOfTwoFilledWarnsAndComputesNothing(execute As String, rating As String, ParamArray namesAndTexts() As String)
         Using form = Started()
-            For Each name In boxes
-                form.Controls(name).Text = "1"
-            Next
+            Fill(form, namesAndTexts)
             Dim warned = False
             Using closer As New Timer With {.Interval = 200}
                 AddHandler closer.Tick,
@@ -81,7 +82,9 @@ Public Class BMIFormTests
                 Click(form, execute)
             End Using
             Assert.True(warned)
-            Assert.All(boxes, Sub(name) Assert.Equal("1", form.Controls(name).Text))
+            For i = 0 To namesAndTexts.Length - 1 Step 2
+                Assert.Equal(namesAndTexts(i + 1), form.Controls(namesAndTexts(i)).Text)
+            Next
             Assert.False(form.Controls(rating).Visible)
         End Using
     End Sub
