@@ -156,7 +156,7 @@ Public Class BMIForm
         Dim b As Double = 0
         ' Splits total inches into feet and leftover inches. Example: 160 lbs at BMI 22.955 gives
         ' 4900, whose root is 70, so 5 ft and 10 in.
-        Do While (a >= 12)
+        Do While (a >= 12 And a < Double.PositiveInfinity)
             b = b + 1
             a = a - 12.0
         Loop

@@ -44,17 +44,19 @@ Public Class BMIFormTests
         End Using
     End Sub
 
-    ' 162 lbs at BMI 21.96875 is exactly 72 inches: 6 ft 0 in, not 5 ft 12 in.
+    ' 162 lbs at BMI 21.96875 is exactly 72 inches: 6 ft 0 in, not 5 ft 12 in. BMI 0 gives an
+    ' endless height, as on the metric side, and must not hang the split into feet.
     <Theory>
-    <InlineData("160", "22.955", " 5", " 10.00")>
-    <InlineData("162", "21.96875", " 6", " 0")>
-    Public Sub EnglishSolvesFeetAndInches(pounds As String, bmi As String, feet As String, inches As String)
+    <InlineData("160", "22.955", " 5", " 10.00", "Healthy")>
+    <InlineData("162", "21.96875", " 6", " 0", "Healthy")>
+    <InlineData("160", "0", " 0", " Infinity", "Underweight")>
+    Public Sub EnglishSolvesFeetAndInches(pounds As String, bmi As String, feet As String, inches As String, rating As String)
         Using form = Started()
             Fill(form, "pounds", pounds, "BMIeng", bmi)
             Click(form, "execeng")
             Assert.Equal(feet, form.Controls("feet").Text)
             Assert.Equal(inches, form.Controls("inches").Text)
-            Assert.Equal("Healthy", form.Controls("rateng").Text)
+            Assert.Equal(rating, form.Controls("rateng").Text)
         End Using
     End Sub
 
